@@ -32,6 +32,14 @@ Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Keeps the offset from the pointer to the window's corner, so the window stays under the
+    ''' pointer while it is dragged.
+    ''' </summary>
+    Private Sub picmain_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        mouse_cursor = New Point(Left - MousePosition.X, Top - MousePosition.Y)
+    End Sub
+
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         BackgroundForm.Show()
         ' Reuses the form icon as the 16x16 caption-bar image.
