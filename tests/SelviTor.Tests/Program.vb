@@ -1,0 +1,62 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the program's own forms on the test's thread, through their default instances as the
+''' program joins them, against the quizzes folder under the temporary HOME that the test command
+''' sets. Each test starts from an empty quizzes folder and closes every form it leaves open.
+''' </summary>
+Public MustInherit Class ProgramTest
+    Implements IDisposable
+
+    Protected Shared ReadOnly Quizzes As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Talrotia_Quizzer_Quizzes")
+
+    Protected Sub New()
+        Assert.StartsWith(Path.GetTempPath(), Quizzes)
+        If Directory.Exists(Quizzes) Then Directory.Delete(Quizzes, True)
+        Directory.CreateDirectory(Quizzes)
+        ' Form1_Load copies the sample quiz from the current directory, where the build puts it.
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+    End Sub
+
+    Friend ReadOnly Property Forms As Global.SelviTor.My.MyProject.MyForms
+        Get
+            Return Global.SelviTor.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Shows the main window as the program's start does, and lets it load.</summary>
+    Protected Function StartMainWindow() As Global.SelviTor.Form1
+        Forms.Form1.Show()
+        Application.DoEvents()
+        Return Forms.Form1
+    End Function
+
+    ''' <summary>Raises Click on a control as a mouse click does, then lets the forms react.</summary>
+    Protected Shared Sub ClickOn(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, New Object() {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Writes quiz title in the program's format: Nan.txt holds the right letter.</summary>
+    Protected Shared Sub WriteQuiz(ByVal title As String, ByVal description As String, ByVal ParamArray questions As String()())
+        Dim folder As String = Path.Combine(Quizzes, title & "Quiz")
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(Quizzes, title), description)
+        File.WriteAllText(Path.Combine(folder, "numberofquestions.txt"), questions.Length.ToString())
+        For n As Integer = 1 To questions.Length
+            Dim q As String() = questions(n - 1)
+            File.WriteAllText(Path.Combine(folder, n & ".txt"), q(0))
+            File.WriteAllText(Path.Combine(folder, n & "a.txt"), q(1))
+            File.WriteAllText(Path.Combine(folder, n & "b.txt"), q(2))
+            File.WriteAllText(Path.Combine(folder, n & "c.txt"), q(3))
+            File.WriteAllText(Path.Combine(folder, n & "d.txt"), q(4))
+            File.WriteAllText(Path.Combine(folder, n & "an.txt"), q(5))
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            open.Dispose()
+        Next
+    End Sub
+End Class
