@@ -13,6 +13,11 @@ Namespace VB6
         Private filePattern As String = "*.*"
         Private refilling As Boolean
 
+        ''' <summary>The names are listed in order, as in the VB6 control.</summary>
+        Public Sub New()
+            Sorted = True
+        End Sub
+
         Public Property Path() As String
             Get
                 Return folder
