@@ -17,6 +17,31 @@ Partial Public Class Createnew
         End If
     End Sub
 
+    ''' <summary>
+    ''' Keeps the offset from the pointer to the form's top-left corner for picmain_MouseMove.
+    ''' </summary>
+    Private Sub picmain_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseDown, Label1.MouseDown
+        mouse_cursor = New Point(Me.Left - MousePosition.X, Me.Top - MousePosition.Y)
+    End Sub
+
+    ''' <summary>
+    ''' Choosing N questions shows the panels p1 to pN and hides the rest; Button1_Click saves only
+    ''' the visible ones.
+    ''' </summary>
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        Dim panels() As Panel = {p1, p2, p3, p4, p5, p6, p7, p8, p9, p10}
+        For n As Integer = 0 To 9
+            panels(n).Visible = n <= ComboBox1.SelectedIndex
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Cancel closes the window without writing anything.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The header picture box shows the form's own icon because the window has no standard
         ' frame to show it.
