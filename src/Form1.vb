@@ -222,8 +222,9 @@ Public Class Form1
         ' absent.
         Dim ax As Boolean = My.Computer.FileSystem.FileExists(lbllocation.Text + "\" + lbltitle.Text + "Quiz\pic.png")
         If ax = True Then
-            ' Image.FromFile keeps pic.png open while picquiz holds the image.
-            picquiz.Image = Image.FromFile(lbllocation.Text + "\" + lbltitle.Text + "Quiz\pic.png")
+            ' The stream keeps pic.png open while picquiz holds the image. Opened as a file rather
+            ' than by Image.FromFile, the path is read the same way as the other quiz files.
+            picquiz.Image = Image.FromStream(System.IO.File.OpenRead(lbllocation.Text + "\" + lbltitle.Text + "Quiz\pic.png"))
         End If
 
         TabPage1.Hide()

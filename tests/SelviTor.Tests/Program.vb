@@ -37,6 +37,16 @@ Public MustInherit Class ProgramTest
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Gives the window manager up to five seconds to carry out a request.</summary>
+    Protected Shared Function Eventually(ByVal condition As Func(Of Boolean)) As Boolean
+        Dim deadline As Date = Date.Now.AddSeconds(5)
+        Do Until condition() OrElse Date.Now > deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+        Return condition()
+    End Function
+
     ''' <summary>Writes quiz title in the program's format: Nan.txt holds the right letter.</summary>
     Protected Shared Sub WriteQuiz(ByVal title As String, ByVal description As String, ByVal ParamArray questions As String()())
         Dim folder As String = Path.Combine(Quizzes, title & "Quiz")
