@@ -47,20 +47,17 @@ Public MustInherit Class ProgramTest
         Return condition()
     End Function
 
-    ''' <summary>Writes quiz title in the program's format: Nan.txt holds the right letter.</summary>
+    ''' <summary>Writes the quiz named title in the program's format: Nan.txt holds the right letter.</summary>
     Protected Shared Sub WriteQuiz(ByVal title As String, ByVal description As String, ByVal ParamArray questions As String()())
         Dim folder As String = Path.Combine(Quizzes, title & "Quiz")
         Directory.CreateDirectory(folder)
         File.WriteAllText(Path.Combine(Quizzes, title), description)
         File.WriteAllText(Path.Combine(folder, "numberofquestions.txt"), questions.Length.ToString())
+        Dim suffixes As String() = {"", "a", "b", "c", "d", "an"}
         For n As Integer = 1 To questions.Length
-            Dim q As String() = questions(n - 1)
-            File.WriteAllText(Path.Combine(folder, n & ".txt"), q(0))
-            File.WriteAllText(Path.Combine(folder, n & "a.txt"), q(1))
-            File.WriteAllText(Path.Combine(folder, n & "b.txt"), q(2))
-            File.WriteAllText(Path.Combine(folder, n & "c.txt"), q(3))
-            File.WriteAllText(Path.Combine(folder, n & "d.txt"), q(4))
-            File.WriteAllText(Path.Combine(folder, n & "an.txt"), q(5))
+            For i As Integer = 0 To 5
+                File.WriteAllText(Path.Combine(folder, n & suffixes(i) & ".txt"), questions(n - 1)(i))
+            Next
         Next
     End Sub
 
