@@ -53,9 +53,8 @@ Public Class Form1
             ' folder named "TQuiz". That folder holds N.txt for the question, Na.txt to Nd.txt for
             ' the choices, Nan.txt for the answer, numberofquestions.txt, and an optional pic.png.
             My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz")
-            ' The source is resolved against the current working directory, not the executable's
-            ' folder.
-            Dim xa As String = My.Computer.FileSystem.CurrentDirectory.ToString & "\The SimpsonsQuiz"
+            ' The source is the sample beside the program, whatever the current working directory.
+            Dim xa As String = AppDomain.CurrentDomain.BaseDirectory & "\The SimpsonsQuiz"
             ' CopyFile without an overwrite flag throws if the target already exists. Here the
             ' folder was created just above, so it is empty.
             My.Computer.FileSystem.CopyFile(xa & "\1.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\1.txt")

@@ -4,6 +4,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub FirstStartInstallsTheSampleQuizAndListsIt()
         Directory.Delete(Quizzes, True)
+        Environment.CurrentDirectory = Path.GetTempPath()
 
         Dim main As Global.SelviTor.Form1 = StartMainWindow()
 

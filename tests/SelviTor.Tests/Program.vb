@@ -14,8 +14,6 @@ Public MustInherit Class ProgramTest
         Assert.StartsWith(Path.GetTempPath(), Quizzes)
         If Directory.Exists(Quizzes) Then Directory.Delete(Quizzes, True)
         Directory.CreateDirectory(Quizzes)
-        ' Form1_Load copies the sample quiz from the current directory, where the build puts it.
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
     End Sub
 
     Friend ReadOnly Property Forms As Global.SelviTor.My.MyProject.MyForms
