@@ -10,6 +10,9 @@ Partial Public Class Createnew
     ''' the list refresh.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Without a name the description path would name the quizzes folder itself, so nothing is
+        ' saved until the name holds more than blanks.
+        If Trim(TextBox1.Text) = "" Then Exit Sub
         ' CreateDirectory also creates Talrotia_Quizzer_Quizzes when it is missing and does not
         ' fail when the folder already exists. Saving again under the same name therefore writes
         ' into the old folder. Files written this time are replaced, but files from the earlier
@@ -41,9 +44,6 @@ Partial Public Class Createnew
         ' The description goes to a file with no extension, named exactly TextBox1.Text, beside
         ' the quiz folder rather than inside it. That puts it directly in the folder
         ' Form1.FileListBox1 is pointed at below, while the question files sit one level deeper.
-        ' With an empty name this path ends in a backslash and names the quizzes folder itself,
-        ' which cannot be opened as a file. The save then stops here, after the folder "Quiz" and
-        ' its count file have been written.
         objWriterS.Write(TextBox2.Text)
         objWriterS.Flush()
         objWriterS.Close()

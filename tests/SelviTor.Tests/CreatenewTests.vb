@@ -6,6 +6,9 @@ Public Class CreatenewTests
         Dim main As Global.SelviTor.Form1 = StartMainWindow()
         ClickOn(main.PictureBox2)
         Dim create As Global.SelviTor.Createnew = Forms.Createnew
+        create.TextBox1.Text = " "
+        ClickOn(create.Button1)
+        Assert.Empty(Directory.GetFileSystemEntries(Quizzes))
         create.TextBox1.Text = "Maths"
         create.TextBox2.Text = "Sums for beginners"
         create.ComboBox1.SelectedIndex = 2
