@@ -224,6 +224,8 @@ Public Class Form1
             ' The stream keeps pic.png open while picquiz holds the image. Opened as a file rather
             ' than by Image.FromFile, the path is read the same way as the other quiz files.
             picquiz.Image = Image.FromStream(System.IO.File.OpenRead(lbllocation.Text + "\" + lbltitle.Text + "Quiz\pic.png"))
+        Else
+            picquiz.Image = Nothing
         End If
 
         TabPage1.Hide()
