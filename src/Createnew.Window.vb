@@ -1,7 +1,7 @@
 Partial Public Class Createnew
     Inherits System.Windows.Forms.Form
 
-    Private Sub picmain_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseMove, Label1.MouseMove
+    Private Sub Panel1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseMove, Label1.MouseMove
         ' MouseMove fires even when no button is held, so this check keeps the window from
         ' following the pointer on a plain hover. Only the left button drags.
         If e.Button = Windows.Forms.MouseButtons.Left Then
@@ -18,9 +18,9 @@ Partial Public Class Createnew
     End Sub
 
     ''' <summary>
-    ''' Keeps the offset from the pointer to the form's top-left corner for picmain_MouseMove.
+    ''' Keeps the offset from the pointer to the form's top-left corner for Panel1_MouseMove.
     ''' </summary>
-    Private Sub picmain_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseDown, Label1.MouseDown
+    Private Sub Panel1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseDown, Label1.MouseDown
         mouse_cursor = New Point(Me.Left - MousePosition.X, Me.Top - MousePosition.Y)
     End Sub
 
@@ -42,7 +42,7 @@ Partial Public Class Createnew
         Me.Close()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Createnew_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The header picture box shows the form's own icon because the window has no standard
         ' frame to show it.
         Me.PictureBox3.Image = Me.Icon.ToBitmap

@@ -6,17 +6,17 @@
 Public Class Form1
 
     ''' <summary>
-    ''' Offset that picmain_MouseMove adds to the screen cursor position to get the new window
+    ''' Offset that Panel1_MouseMove adds to the screen cursor position to get the new window
     ''' location while dragging.
     ''' </summary>
     Dim mouse_cursor As Point
 
     Public Sub New()
         InitializeComponent()
-        ' These must list the same controls as the Handles clause of picmain_MouseMove, so a drag
+        ' These must list the same controls as the Handles clause of Panel1_MouseMove, so a drag
         ' that starts on the caption text behaves like one that starts on the bar.
-        AddHandler Panel1.MouseDown, AddressOf picmain_MouseDown
-        AddHandler Label1.MouseDown, AddressOf picmain_MouseDown
+        AddHandler Panel1.MouseDown, AddressOf Panel1_MouseDown
+        AddHandler Label1.MouseDown, AddressOf Panel1_MouseDown
     End Sub
 
     ''' <summary>
@@ -24,7 +24,7 @@ Public Class Form1
     ''' Location for a top-level form. For example, cursor (500, 300) plus offset (-120, -10) puts
     ''' the form at (380, 290).
     ''' </summary>
-    Private Sub picmain_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseMove, Label1.MouseMove
+    Private Sub Panel1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseMove, Label1.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Dim curX As Point = MousePosition
             curX.Offset(mouse_cursor.X, mouse_cursor.Y)
@@ -36,7 +36,7 @@ Public Class Form1
     ''' Keeps the offset from the pointer to the window's corner, so the window stays under the
     ''' pointer while it is dragged.
     ''' </summary>
-    Private Sub picmain_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Panel1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         mouse_cursor = New Point(Left - MousePosition.X, Top - MousePosition.Y)
     End Sub
 
@@ -177,17 +177,17 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Despite the PictureBox6 names, these three handlers serve PictureBox1, the minimize button.
+    ''' Minimize button skin, as for the close button above.
     ''' </summary>
-    Private Sub PictureBox6_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
+    Private Sub PictureBox1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
         PictureBox1.Image = My.Resources.vistamin3
     End Sub
 
-    Private Sub PictureBox6_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseLeave
+    Private Sub PictureBox1_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseLeave
         PictureBox1.Image = My.Resources.vistamin1
     End Sub
 
-    Private Sub PictureBox6_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
+    Private Sub PictureBox1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
         PictureBox1.Image = My.Resources.vistamin2
     End Sub
 
@@ -312,10 +312,10 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles the Next Question button. The current answer is scored before
-    ''' the quiz moves on, so the last question is counted too.
+    ''' Next Question button. The current answer is scored before the quiz moves on, so the last
+    ''' question is counted too.
     ''' </summary>
-    Private Sub lblquestionnumber_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Compares an Integer with text, so VB converts lblanswer.Text to a number. It must hold 0
         ' to 3 here; other text raises InvalidCastException. With nothing selected, SelectedIndex
         ' is -1 and the answer counts as wrong.
@@ -467,7 +467,7 @@ Public Class Form1
         Help.Show()
     End Sub
 
-    Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picturebox10.click
+    Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.Click
         Remove.Show()
     End Sub
 
@@ -501,7 +501,7 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This is the caption-bar minimize button; its skin handlers are the PictureBox6_* methods
+    ''' This is the caption-bar minimize button; its skin handlers are the PictureBox1_* methods
     ''' above.
     ''' </summary>
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
