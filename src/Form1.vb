@@ -26,9 +26,9 @@ Public Class Form1
     ''' </summary>
     Private Sub Panel1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseMove, Label1.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            Dim curX As Point = MousePosition
-            curX.Offset(mouse_cursor.X, mouse_cursor.Y)
-            Location = curX
+            Dim p As Point = MousePosition
+            p.Offset(mouse_cursor.X, mouse_cursor.Y)
+            Location = p
         End If
     End Sub
 
@@ -46,78 +46,77 @@ Public Class Form1
         PictureBox3.Image = Icon.ToBitmap
         ' The existence of the quizzes folder is the only first-run test. Once it exists, the
         ' sample quiz is never installed again, even if it has been removed.
-        Dim ax As Boolean = My.Computer.FileSystem.DirectoryExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString + "\Talrotia_Quizzer_Quizzes\")
-        If ax = False Then
+        If My.Computer.FileSystem.DirectoryExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString + "\Talrotia_Quizzer_Quizzes\") = False Then
             My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\")
             ' Each quiz T is stored as a plain file named T, holding the description, next to a
             ' folder named "TQuiz". That folder holds N.txt for the question, Na.txt to Nd.txt for
             ' the choices, Nan.txt for the answer, numberofquestions.txt, and an optional pic.png.
             My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz")
             ' The source is the sample beside the program, whatever the current working directory.
-            Dim xa As String = AppDomain.CurrentDomain.BaseDirectory & "\The SimpsonsQuiz"
+            Dim sampleFolder As String = AppDomain.CurrentDomain.BaseDirectory & "\The SimpsonsQuiz"
             ' CopyFile without an overwrite flag throws if the target already exists. Here the
             ' folder was created just above, so it is empty.
-            My.Computer.FileSystem.CopyFile(xa & "\1.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\1.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\10.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\10.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\10a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\10a.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\10an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\10an.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\10b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\10b.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\10c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\10c.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\10d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\10d.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\1a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\1a.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\1an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\1an.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\1b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\1b.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\1c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\1c.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\1d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\1d.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\2.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\2.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\2a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\2a.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\2an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\2an.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\2b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\2b.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\2c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\2c.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\2d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\2d.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\3.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\3.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\3a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\3a.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\3an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\3an.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\3b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\3b.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\3c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\3c.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\3d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\3d.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\4.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\4.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\4a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\4a.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\4an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\4an.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\4b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\4b.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\4c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\4c.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\4d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\4d.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\5.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\5.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\5a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\5a.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\5an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\5an.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\5b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\5b.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\5c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\5c.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\5d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\5d.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\6.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\6.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\6a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\6a.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\6an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\6an.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\6b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\6b.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\6c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\6c.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\6d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\6d.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\7.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\7.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\7a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\7a.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\7an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\7an.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\7b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\7b.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\7c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\7c.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\7d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\7d.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\8.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\8.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\8a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\8a.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\8an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\8an.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\8b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\8b.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\8c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\8c.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\8d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\8d.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\9.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\9.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\9a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\9a.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\9an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\9an.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\9b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\9b.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\9c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\9c.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\9d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\9d.txt")
-            My.Computer.FileSystem.CopyFile(xa & "\numberofquestions.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\numberofquestions.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\1.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\1.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\10.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\10.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\10a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\10a.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\10an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\10an.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\10b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\10b.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\10c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\10c.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\10d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\10d.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\1a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\1a.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\1an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\1an.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\1b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\1b.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\1c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\1c.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\1d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\1d.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\2.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\2.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\2a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\2a.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\2an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\2an.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\2b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\2b.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\2c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\2c.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\2d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\2d.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\3.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\3.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\3a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\3a.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\3an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\3an.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\3b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\3b.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\3c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\3c.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\3d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\3d.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\4.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\4.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\4a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\4a.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\4an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\4an.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\4b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\4b.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\4c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\4c.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\4d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\4d.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\5.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\5.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\5a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\5a.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\5an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\5an.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\5b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\5b.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\5c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\5c.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\5d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\5d.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\6.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\6.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\6a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\6a.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\6an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\6an.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\6b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\6b.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\6c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\6c.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\6d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\6d.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\7.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\7.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\7a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\7a.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\7an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\7an.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\7b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\7b.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\7c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\7c.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\7d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\7d.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\8.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\8.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\8a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\8a.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\8an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\8an.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\8b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\8b.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\8c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\8c.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\8d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\8d.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\9.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\9.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\9a.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\9a.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\9an.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\9an.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\9b.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\9b.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\9c.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\9c.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\9d.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\9d.txt")
+            My.Computer.FileSystem.CopyFile(sampleFolder & "\numberofquestions.txt", My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\" + "The SimpsonsQuiz\numberofquestions.txt")
             ' The description file has no extension. Its name is what the list shows as the quiz
             ' title, and it must match the folder name minus the "Quiz" suffix.
             Dim IO_Write As New System.IO.StreamWriter(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Talrotia_Quizzer_Quizzes\The Simpsons")
@@ -219,8 +218,7 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The picture is optional; the other quiz files are opened without a check and throw if
         ' absent.
-        Dim ax As Boolean = My.Computer.FileSystem.FileExists(lbllocation.Text + "\" + lbltitle.Text + "Quiz\pic.png")
-        If ax = True Then
+        If My.Computer.FileSystem.FileExists(lbllocation.Text + "\" + lbltitle.Text + "Quiz\pic.png") Then
             ' The stream keeps pic.png open while picquiz holds the image. Opened as a file rather
             ' than by Image.FromFile, the path is read the same way as the other quiz files.
             picquiz.Image = Image.FromStream(System.IO.File.OpenRead(lbllocation.Text + "\" + lbltitle.Text + "Quiz\pic.png"))
@@ -330,11 +328,10 @@ Public Class Form1
             TabPage1.Hide()
             TabPage2.Hide()
             TabPage3.Show()
-            Dim d As Integer
+            Dim score As Integer
             ' Score is total minus wrong. For example, 10 questions with 3 wrong gives "7/10".
-            d = lblnumberofquestions.Text - lblwronganswers.Text
-            Dim ans = (d & "/" & lblnumberofquestions.Text)
-            lblresult.Text = ans
+            score = lblnumberofquestions.Text - lblwronganswers.Text
+            lblresult.Text = score & "/" & lblnumberofquestions.Text
         Else
             ' The new number names the next files, so question files must be numbered 1 to N with
             ' no leading zeros. For example, "3" + 1 gives "4", which opens 4.txt.
