@@ -520,9 +520,9 @@ Partial Public Class Createnew
         ' first means the final assignment is always a change of Path. The list is then read again
         ' even when it already showed the quizzes folder, so it can pick up the description file
         ' written above.
-        Form1.FileListBox1.Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString
+        Form1.FileListBox1.Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         ' This path keeps its trailing backslash. The description file written above lies directly
         ' in this folder.
-        Form1.FileListBox1.Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\"
+        Form1.FileListBox1.Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Talrotia_Quizzer_Quizzes\"
     End Sub
 End Class

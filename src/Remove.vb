@@ -5,7 +5,7 @@
 Public Class Remove
 
     Private Sub Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        FileListBox1.Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString() + "\Talrotia_Quizzer_Quizzes\"
+        FileListBox1.Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\Talrotia_Quizzer_Quizzes\"
     End Sub
 
     ''' <summary>
@@ -15,8 +15,8 @@ Public Class Remove
         If FileListBox1.SelectedIndex = -1 Then Exit Sub
         My.Computer.FileSystem.DeleteFile(FileListBox1.Path + FileListBox1.SelectedItem.ToString())
         My.Computer.FileSystem.DeleteDirectory(FileListBox1.Path + FileListBox1.SelectedItem.ToString() + "Quiz", FileIO.DeleteDirectoryOption.DeleteAllContents)
-        Form1.FileListBox1.Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString
-        Form1.FileListBox1.Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments.ToString & "\Talrotia_Quizzer_Quizzes\"
+        Form1.FileListBox1.Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+        Form1.FileListBox1.Path = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Talrotia_Quizzer_Quizzes\"
         Close()
     End Sub
 End Class
