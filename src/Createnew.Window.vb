@@ -30,7 +30,7 @@ Partial Public Class Createnew
     ''' </summary>
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         Dim panels() As Panel = {p1, p2, p3, p4, p5, p6, p7, p8, p9, p10}
-        For n As Integer = 0 To 9
+        For n As Integer = 0 To panels.Length - 1
             panels(n).Visible = n <= ComboBox1.SelectedIndex
         Next
     End Sub
